@@ -19,16 +19,18 @@ Public Class AboutForm
         Try
             osArchitecture = New ManagementClass("Win32_OperatingSystem")
             With osArchitecture
-                For Each mgtObject As ManagementObject In .GetInstances()
-                    For Each propData As PropertyData In mgtObject.Properties
-                        If propData.Name = "OSArchitecture" Then
-                            osVersion = propData.Value.ToString
-                            ' Exit For leaves only the property loop, so later instances can still
-                            ' overwrite the value.
-                            Exit For
-                        End If
+                Using instances As ManagementObjectCollection = .GetInstances()
+                    For Each mgtObject As ManagementObject In instances
+                        For Each propData As PropertyData In mgtObject.Properties
+                            If propData.Name = "OSArchitecture" Then
+                                osVersion = propData.Value.ToString
+                                ' Exit For leaves only the property loop, so later instances can still
+                                ' overwrite the value.
+                                Exit For
+                            End If
+                        Next
                     Next
-                Next
+                End Using
             End With
 
         Catch ex As Exception
@@ -67,11 +69,11 @@ Public Class AboutForm
     Private Function GetOsInstallDate()
         Dim installDate As Date
         Try
-            Dim osInfo As New ManagementObjectSearcher("SELECT * FROM Win32_OperatingSystem")
-
-            For Each queryObject As ManagementObject In osInfo.Get()
-                installDate = ManagementDateTimeConverter.ToDateTime(queryObject("InstallDate"))
-            Next
+            Using osInfo As New ManagementObjectSearcher("SELECT * FROM Win32_OperatingSystem"), queryCollection As ManagementObjectCollection = osInfo.Get()
+                For Each queryObject As ManagementObject In queryCollection
+                    installDate = ManagementDateTimeConverter.ToDateTime(queryObject("InstallDate"))
+                Next
+            End Using
 
             Return installDate
 

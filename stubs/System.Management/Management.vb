@@ -22,6 +22,14 @@ Public Class ManagementObject
     End Property
 End Class
 
+Public Class ManagementObjectCollection
+    Inherits List(Of ManagementObject)
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
+End Class
+
 Public Class ManagementClass
     Private ReadOnly path As String
 
@@ -29,7 +37,7 @@ Public Class ManagementClass
         Me.path = path
     End Sub
 
-    Public Function GetInstances() As List(Of ManagementObject)
+    Public Function GetInstances() As ManagementObjectCollection
         Return Wmi.Instances(path.Substring(path.LastIndexOf(":"c) + 1))
     End Function
 
@@ -38,15 +46,19 @@ Public Class ManagementClass
 End Class
 
 Public Class ManagementObjectSearcher
+    Implements IDisposable
     Private ReadOnly query As String
 
     Public Sub New(query As String)
         Me.query = query
     End Sub
 
-    Public Function [Get]() As List(Of ManagementObject)
+    Public Function [Get]() As ManagementObjectCollection
         Return Wmi.Instances(Text.RegularExpressions.Regex.Match(query, "\bFROM\s+(\w+)", Text.RegularExpressions.RegexOptions.IgnoreCase).Groups(1).Value)
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
 End Class
 
 Public NotInheritable Class ManagementDateTimeConverter
@@ -68,7 +80,7 @@ End Class
 
 Friend Module Wmi
     ''' <summary>The instances of a WMI class; only Win32_OperatingSystem is known.</summary>
-    Friend Function Instances(className As String) As List(Of ManagementObject)
+    Friend Function Instances(className As String) As ManagementObjectCollection
         If Not String.Equals(className, "Win32_OperatingSystem", StringComparison.OrdinalIgnoreCase) Then
             Throw New ArgumentException("Invalid class: " & className)
         End If
@@ -76,6 +88,6 @@ Friend Module Wmi
         os.Properties.Add(New PropertyData("OSArchitecture", If(Environment.Is64BitOperatingSystem, "64-bit", "32-bit")))
         ' The machine's identity is written when the system is installed.
         os.Properties.Add(New PropertyData("InstallDate", ManagementDateTimeConverter.ToDmtfDateTime(IO.File.GetLastWriteTime("/etc/machine-id"))))
-        Return New List(Of ManagementObject) From {os}
+        Return New ManagementObjectCollection From {os}
     End Function
 End Module
