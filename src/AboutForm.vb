@@ -13,17 +13,17 @@ Public Class AboutForm
     ''' Keeps "32-bit" when no instance has an OSArchitecture property and returns "" if the WMI
     ''' query fails.
     ''' </summary>
-    Private Function GetOsVer()
-        Dim osArchitecture As ManagementClass = Nothing
-        Dim osVersion = "32-bit"
+    Private Function GetOsPlatform()
+        Dim osClass As ManagementClass = Nothing
+        Dim osPlatform = "32-bit"
         Try
-            osArchitecture = New ManagementClass("Win32_OperatingSystem")
-            With osArchitecture
+            osClass = New ManagementClass("Win32_OperatingSystem")
+            With osClass
                 Using instances As ManagementObjectCollection = .GetInstances()
                     For Each mgtObject As ManagementObject In instances
                         For Each propData As PropertyData In mgtObject.Properties
                             If propData.Name = "OSArchitecture" Then
-                                osVersion = propData.Value.ToString
+                                osPlatform = propData.Value.ToString
                                 ' Exit For leaves only the property loop, so later instances can still
                                 ' overwrite the value.
                                 Exit For
@@ -34,14 +34,14 @@ Public Class AboutForm
             End With
 
         Catch ex As Exception
-            osVersion = String.Empty
+            osPlatform = String.Empty
         Finally
-            If osArchitecture IsNot Nothing Then
-                osArchitecture.Dispose()
+            If osClass IsNot Nothing Then
+                osClass.Dispose()
             End If
         End Try
 
-        Return osVersion
+        Return osPlatform
     End Function
     Public ReadOnly Property CurrentNMVersion() As String
         Get
@@ -58,7 +58,7 @@ Public Class AboutForm
         ' Version 6.1.7601 shows as "6.1".
         os_version.Text = Environment.OSVersion.Version.Major.ToString() + "." + Environment.OSVersion.Version.Minor.ToString()
         nf_version.Text = Environment.Version.ToString()
-        os_patform.Text = GetOsVer()
+        os_patform.Text = GetOsPlatform()
         os_installdate.Text = GetOsInstallDate()
     End Sub
 
